@@ -11,7 +11,7 @@ Public Class データ出力
     Dim _振込み日 As Date = Today
     Dim source As 換金振込DataSet = CType(Application.Current.Resources("dataCashe"), 換金振込DataSet)
     Dim saveTo As New Microsoft.Win32.SaveFileDialog
-    Dim _connection As Data.Common.DbConnection = New System.Data.SqlClient.SqlConnection(Application.Current.Resources("DbConnectionString"))
+    Dim _connection As System.Data.Common.DbConnection = New System.Data.SqlClient.SqlConnection(Application.Current.Resources("DbConnectionString"))
 
     Private Sub データ出力_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Loaded
         Me.DataContext = 委託者Settings.Default
@@ -36,7 +36,7 @@ Public Class データ出力
             ' three run against it; Finally closes it even when export fails.
             _connection.Open()
             Using tableAdapter As New 換金振込DataSetTableAdapters.振込データTableAdapter
-                tableAdapter.Connection = CType(_connection, Data.SqlClient.SqlConnection)
+                tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
                 tableAdapter.FillBy未処理分(acceptance)
             End Using
             ' With nothing pending, no file is written and no rows are stamped.
@@ -82,15 +82,15 @@ Public Class データ出力
 
     Public Sub LoadBank(ByVal table As 換金振込DataSet.銀行マスタDataTable)
         Using tableAdapter As New 換金振込DataSetTableAdapters.銀行マスタTableAdapter
-            tableAdapter.Connection = CType(_connection, Data.SqlClient.SqlConnection)
+            tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
             tableAdapter.Fill(table)
         End Using
     End Sub
 
     Private Sub Mark振込み済()
-        Using command As Data.SqlClient.SqlCommand = CType(_connection.CreateCommand, Data.SqlClient.SqlCommand)
+        Using command As System.Data.SqlClient.SqlCommand = CType(_connection.CreateCommand, System.Data.SqlClient.SqlCommand)
             command.CommandText = "UPDATE [請求] SET [振込処理日時] = @pDate WHERE [振込処理日時] IS NULL"
-            command.Parameters.Add("@pDate", Data.SqlDbType.DateTime)
+            command.Parameters.Add("@pDate", System.Data.SqlDbType.DateTime)
             command.Parameters("@pDate").Value = _振込み日
             command.ExecuteNonQuery
         End Using

@@ -15,7 +15,7 @@ Partial Public Class 請求
             ' that were added but not yet saved stay in the table, and fetched rows are merged
             ' into it by primary key.
             TableAdapter.ClearBeforeFill = False
-            TableAdapter.Connection = New Data.SqlClient.SqlConnection(connectionString)
+            TableAdapter.Connection = New System.Data.SqlClient.SqlConnection(connectionString)
             TableAdapter.Fill(source)
         End Using
         ' Reapplies the paid-row filter to the refilled table.
@@ -104,15 +104,15 @@ Partial Public Class 請求
                 If Not source.FindBy伝票番号(r.伝票番号) Is Nothing And skipDuplicate Then Continue Do
                 Try
                     source.Add請求Row(r)
-                Catch vc As Data.ConstraintException
+                Catch vc As System.Data.ConstraintException
                     MessageBox.Show(vc.Message & vbNewLine & "読み込むファイルをご確認ください。", "請求データ Excel読み込み")
                     Return
                 End Try
             Loop
             ' Shop data is fetched only when this import added rows.
-            If source.Any(Function(r) r.RowState = Data.DataRowState.Added) Then 'データを追加した場合
+            If source.Any(Function(r) r.RowState = System.Data.DataRowState.Added) Then 'データを追加した場合
                 Using TableAdapter As New 換金振込DataSetTableAdapters.店舗TableAdapter()
-                    TableAdapter.Connection = New Data.SqlClient.SqlConnection(connectionString)
+                    TableAdapter.Connection = New System.Data.SqlClient.SqlConnection(connectionString)
                     TableAdapter.FillBy請求(data.店舗, source)
                 End Using
             End If
@@ -132,7 +132,7 @@ Partial Public Class 請求
     End Sub
     Private Sub SaveData()
         Using TableAdapter As New 換金振込DataSetTableAdapters.請求TableAdapter
-            TableAdapter.Connection = New Data.SqlClient.SqlConnection(connectionString)
+            TableAdapter.Connection = New System.Data.SqlClient.SqlConnection(connectionString)
             TableAdapter.Update(source)
         End Using
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class 請求
     Private Sub cmdDeleteAll_Click(sender As Object, e As RoutedEventArgs) Handles cmdDeleteAll.Click
         ' Added rows are excluded because Delete on an Added row removes it from the table
         ' outright.
-        For Each dr In source.Where(Function(r) r.RowState <> Data.DataRowState.Added)
+        For Each dr In source.Where(Function(r) r.RowState <> System.Data.DataRowState.Added)
             dr.Delete()
         Next
         SaveData()

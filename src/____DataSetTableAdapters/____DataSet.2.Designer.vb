@@ -190,7 +190,7 @@ Namespace 換金振込DataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.換金振込.My.MySettings.Default.換金振込ConnectionString
+            Me._connection.ConnectionString = Global.換金振込.MySettings.Default.換金振込ConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

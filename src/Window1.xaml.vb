@@ -15,6 +15,16 @@ Public Class Application
             My.Settings.Reload()
         End If
 
+        ' Until a server is saved, the connection is read from the parent system's INI file; a
+        ' cancelled choice leaves the settings as they were.
+        If String.IsNullOrEmpty(My.Settings.Server) Then
+            Try
+                LoadConnection(ChooseIni())
+            Catch ex As IO.FileNotFoundException
+                System.Windows.MessageBox.Show(ex.Message)
+            End Try
+        End If
+
         ' Without a server name DbConnectionString is left as it was.
         If Not String.IsNullOrEmpty(My.Settings.Server) Then
             BuildConnectionString()

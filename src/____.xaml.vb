@@ -161,6 +161,8 @@ Public Class 店舗情報
     Private Sub Button1_Click(sender As System.Object, e As System.Windows.RoutedEventArgs)
         Dim shop As 換金振込DataSet.店舗Row = source.店舗.New店舗Row
         shop.加盟店番号 = (CInt(source.店舗.Max(Function(r) r.加盟店番号)) + 1).ToString("d3")
+        ' The columns do not allow nulls: the name is typed in the list, and the account is set by 店舗情報変更.
+        shop.店名 = "" : shop.銀行コード = "" : shop.支店コード = "" : shop.口座番号 = ""
         source.店舗.Add店舗Row(shop)
         店舗リスト.SelectedItem = shop
     End Sub

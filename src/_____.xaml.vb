@@ -110,7 +110,8 @@ Partial Public Class 銀行マスタ
 
     ''' <summary>
     ''' TableLock locks the destination table during the copy, and BatchSize 0 sends every row in a
-    ''' single batch. Rows are only inserted, and no existing row is updated.
+    ''' single batch. Only the rows added since the load, those read from CSV, are inserted; the rows
+    ''' loaded from the database are neither inserted again nor updated.
     ''' </summary>
     Public Function UpdateTable(connection As String, source As 換金振込DataSet.銀行マスタDataTable) As Integer
         Using sbc As New SqlBulkCopy(connection, SqlBulkCopyOptions.TableLock)
@@ -122,7 +123,7 @@ Partial Public Class 銀行マスタ
                     sbc.ColumnMappings.Add(col.ColumnName, col.ColumnName)
                 End If
             Next
-            sbc.WriteToServer(source)
+            sbc.WriteToServer(source, DataRowState.Added)
         End Using
     End Function
 

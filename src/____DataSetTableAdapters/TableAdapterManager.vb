@@ -44,7 +44,9 @@ Namespace 換金振込DataSetTableAdapters
         End Function
 
         '''<summary>
-        '''Fills what 店舗情報 shows: 銀行マスタ with 銀行, 口座 and 店舗.
+        '''Fills what 店舗情報 shows: 銀行マスタ with 銀行, 口座 and 店舗. 店舗情報 calls this each time it is
+        '''activated, after each of its message boxes too, so fetched rows are merged by key, as 請求 does,
+        '''and the selected shop and rows not yet saved stay.
         '''</summary>
         Public Sub Fill店舗情報(ByVal connectionString As String, ByVal dataSet As 換金振込DataSet)
             Using con As New Global.System.Data.SqlClient.SqlConnection(connectionString)
@@ -52,6 +54,9 @@ Namespace 換金振込DataSetTableAdapters
                     bank.Connection = con
                     account.Connection = con
                     shop.Connection = con
+                    bank.ClearBeforeFill = False
+                    account.ClearBeforeFill = False
+                    shop.ClearBeforeFill = False
                     bank.FillWith銀行Table(dataSet)
                     account.Fill(dataSet.口座)
                     shop.Fill(dataSet.店舗)

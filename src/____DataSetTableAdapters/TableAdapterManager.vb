@@ -12,19 +12,10 @@ Namespace 換金振込DataSetTableAdapters
 
         Private _店舗TableAdapter As 店舗TableAdapter
 
-        Private _connection As Global.System.Data.SqlClient.SqlConnection
-
         '''<summary>
         '''The connection that UpdateAll saves on.
         '''</summary>
-        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
-            Get
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-            End Set
-        End Property
+        Public Property Connection As Global.System.Data.SqlClient.SqlConnection
 
         '''<summary>
         '''Fills 銀行マスタ, 店舗 and 請求, which the main menu decides on.

@@ -15,13 +15,6 @@ Namespace 換金振込DataSetTableAdapters
 
         Private _command As Global.System.Data.SqlClient.SqlCommand
 
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
         Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
@@ -41,14 +34,7 @@ Namespace 換金振込DataSetTableAdapters
             End Set
         End Property
 
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
+        Public Property ClearBeforeFill As Boolean = true
 
         Private ReadOnly Property Command() As Global.System.Data.SqlClient.SqlCommand
             Get

@@ -158,6 +158,9 @@ Partial Public Class 請求
         ' are filled in.
         source.BeginLoadData()
         source.Add請求Row(dr)
+        ' When the table was empty at BeginLoadData, it holds back the list's change notices until
+        ' EndLoadData, so the list is refreshed to show the new row.
+        請求List.Items.Refresh()
         請求List.SelectedItem = dr
     End Sub
 

@@ -12,6 +12,7 @@ Public Class データ出力
     Dim source As 換金振込DataSet = CType(Application.Current.Resources("dataCashe"), 換金振込DataSet)
     Dim saveTo As New Microsoft.Win32.SaveFileDialog
     Dim _connection As System.Data.Common.DbConnection = New System.Data.SqlClient.SqlConnection(Application.Current.Resources("DbConnectionString"))
+    Dim _transaction As System.Data.SqlClient.SqlTransaction
 
     Private Sub データ出力_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Loaded
         Me.DataContext = 委託者Settings.Default
@@ -33,14 +34,19 @@ Public Class データ出力
             Dim acceptance As 換金振込DataSet.振込データDataTable = source.振込データ
 
             ' One connection is opened here and shared by both adapters and the update, so all
-            ' three run against it; Finally closes it even when export fails.
+            ' three run against it in one serializable transaction: a claim added meanwhile waits
+            ' and is neither written nor stamped. Finally closes it, rolling back when export fails.
             _connection.Open()
+            _transaction = CType(_connection.BeginTransaction(System.Data.IsolationLevel.Serializable), System.Data.SqlClient.SqlTransaction)
             Using tableAdapter As New 換金振込DataSetTableAdapters.振込データTableAdapter
                 tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
+                tableAdapter.Transaction = _transaction
                 tableAdapter.FillBy未処理分(acceptance)
             End Using
-            ' With nothing pending, no file is written and no rows are stamped.
+            ' With nothing pending, no file is written and no rows are stamped, and the transaction
+            ' ends before the message waits.
             If Not acceptance.Any Then
+                _transaction.Rollback()
                 MessageBox.Show("出力する請求データがありません。")
             Else
                 ' The file is written before rows are stamped, so an exception while writing
@@ -48,8 +54,11 @@ Public Class データ出力
                 Output(acceptance)
                 ' Stamps every 請求 row whose 振込処理日時 is still NULL with the chosen transfer date.
                 Mark振込み済()
+                _transaction.Commit()
                 Me.Close()
             End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         Finally
             _connection.Close()
         End Try
@@ -83,12 +92,14 @@ Public Class データ出力
     Public Sub LoadBank(ByVal table As 換金振込DataSet.銀行マスタDataTable)
         Using tableAdapter As New 換金振込DataSetTableAdapters.銀行マスタTableAdapter
             tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
+            tableAdapter.Transaction = _transaction
             tableAdapter.Fill(table)
         End Using
     End Sub
 
     Private Sub Mark振込み済()
         Using command As System.Data.SqlClient.SqlCommand = CType(_connection.CreateCommand, System.Data.SqlClient.SqlCommand)
+            command.Transaction = _transaction
             command.CommandText = "UPDATE [請求] SET [振込処理日時] = @pDate WHERE [振込処理日時] IS NULL"
             command.Parameters.Add("@pDate", System.Data.SqlDbType.DateTime)
             command.Parameters("@pDate").Value = _振込み日
@@ -97,9 +108,10 @@ Public Class データ出力
     End Sub
 
     Private Sub txt振込み日_LostFocus(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs) Handles txt振込み日.LostFocus
-        ' Date.Parse uses the current culture; text it cannot parse throws and leaves _振込み日
-        ' unchanged.
-        _振込み日 = Date.Parse(txt振込み日.Text)
+        ' The current culture parses the text; text it cannot parse leaves _振込み日 unchanged and
+        ' shows that date again.
+        Dim parsed As Date
+        If Date.TryParse(txt振込み日.Text, parsed) Then _振込み日 = parsed Else txt振込み日.Text = _振込み日.ToShortDateString
     End Sub
 
     Private Sub CommandBinding_Executed(ByVal sender As System.Object, ByVal e As System.Windows.Input.ExecutedRoutedEventArgs)
@@ -118,7 +130,7 @@ Public Class データ出力
         e.CanExecute = True
     End Sub
     Private Sub txtOutputPath_LostFocus(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs) Handles txtOutputPath.LostFocus
-        Dim newPath = Path.GetDirectoryName(saveTo.FileName)
+        Dim newPath = Path.GetDirectoryName(txtOutputPath.Text)
         If Not String.IsNullOrEmpty(newPath) Then
             saveTo.InitialDirectory = newPath
             委託者Settings.Default.出力パス = newPath

@@ -288,13 +288,13 @@ Module StringFormat
 
     ''' <summary>
     ''' Removes at most one quote from each end, and each end is checked on its own. For example,
-    ''' "abc with a leading quote only gives abc, and a value wrapped in doubled quotes keeps one
-    ''' quote on each side.
+    ''' "abc with a leading quote only gives abc, a value wrapped in doubled quotes keeps one
+    ''' quote on each side, and a lone quote gives an empty string.
     ''' </summary>
     Public Function TrimQuoted(ByVal str As String) As String
         ' The input must not be empty, because First and Last throw on an empty sequence.
         Dim leftIndex As Integer = If(str.First = """"c, 1, 0)
-        Dim rightIndex As Integer = If(str.Last = """"c, 1, 0)
+        Dim rightIndex As Integer = If(str.Length > leftIndex AndAlso str.Last = """"c, 1, 0)
         Return str.Substring(leftIndex, str.Length - (leftIndex + rightIndex))
     End Function
 

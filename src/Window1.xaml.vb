@@ -6,11 +6,13 @@ Public Class Application
         ' Resolves where the per-user settings file lives, whether or not it exists yet.
         config = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
 
-        ' A user.config in the working directory overwrites the per-user file; Reload makes
-        ' My.Settings pick up the copied values.
-        If IO.File.Exists("user.config") Then
+        ' A user.config beside the program, where Application_Exit writes it, overwrites the
+        ' per-user file, whose folder is made first; Reload makes My.Settings pick up the copied values.
+        Dim savedPath = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "user.config")
+        If IO.File.Exists(savedPath) Then
             Dim userPath = config.FilePath
-            IO.File.Copy("user.config", userPath, True)
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(userPath))
+            IO.File.Copy(savedPath, userPath, True)
 
             My.Settings.Reload()
         End If

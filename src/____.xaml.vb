@@ -110,7 +110,11 @@ Public Class 店舗情報
             Case Windows.MessageBoxResult.Yes
                 Dim shop As 換金振込DataSet.店舗Row = DirectCast(店舗リスト.SelectedItem, DataRowView).Row
                 店舗情報更新(shop, True)
-                UpdateTables()
+                Try
+                    UpdateTables()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "口座情報変更")
+                End Try
             Case Else
                 Return
         End Select
@@ -123,7 +127,11 @@ Public Class 店舗情報
             Case Windows.MessageBoxResult.Yes
                 Dim shop As 換金振込DataSet.店舗Row = DirectCast(店舗リスト.SelectedItem, DataRowView).Row
                 店舗情報更新(shop, False)
-                UpdateTables()
+                Try
+                    UpdateTables()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "店舗情報変更")
+                End Try
             Case Else
                 Return
         End Select
@@ -160,11 +168,12 @@ Public Class 店舗情報
 
     Private Sub Button1_Click(sender As System.Object, e As System.Windows.RoutedEventArgs)
         Dim shop As 換金振込DataSet.店舗Row = source.店舗.New店舗Row
-        shop.加盟店番号 = (CInt(source.店舗.Max(Function(r) r.加盟店番号)) + 1).ToString("d3")
+        ' Numbers are compared as numbers, so widths may differ; the first shop gets 001.
+        shop.加盟店番号 = (source.店舗.Select(Function(r) CInt(r.加盟店番号)).DefaultIfEmpty().Max() + 1).ToString("d3")
         ' The columns do not allow nulls: the name is typed in the list, and the account is set by 店舗情報変更.
         shop.店名 = "" : shop.銀行コード = "" : shop.支店コード = "" : shop.口座番号 = ""
         source.店舗.Add店舗Row(shop)
-        店舗リスト.SelectedItem = shop
+        店舗リスト.SelectedItem = source.店舗.DefaultView.Cast(Of DataRowView).First(Function(v) v.Row Is shop)
     End Sub
 
 End Class

@@ -83,10 +83,11 @@ Partial Public Class 銀行マスタ
     End Sub
 
     ''' <summary>
-    ''' The buttons are restored before EndInvoke, so they are re-enabled even when EndInvoke
-    ''' rethrows the save's exception.
+    ''' The buttons and the window's cursor are restored before EndInvoke, so they are reset even
+    ''' when EndInvoke rethrows the save's exception.
     ''' </summary>
     Public Function updated(ar As IAsyncResult) As Boolean
+        Cursor = Nothing
         cmdSave.Cursor = Cursors.Hand
         cmdReadCsv.Cursor = Cursors.Hand
         cmdSave.IsEnabled = True

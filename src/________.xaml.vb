@@ -13,8 +13,9 @@ Partial Public Class 請求
         Using TableAdapter As New 換金振込DataSetTableAdapters.請求TableAdapter
             ' Activated fires each time the window regains focus. With ClearBeforeFill False, rows
             ' that were added but not yet saved stay in the table, and fetched rows are merged
-            ' into it by primary key.
+            ' into it by primary key; PreserveChanges keeps the current values of unsaved edits.
             TableAdapter.ClearBeforeFill = False
+            TableAdapter.Adapter.FillLoadOption = System.Data.LoadOption.PreserveChanges
             TableAdapter.Connection = New System.Data.SqlClient.SqlConnection(connectionString)
             TableAdapter.Fill(source)
         End Using
@@ -75,14 +76,17 @@ Partial Public Class 請求
             End Select
             Dim 項目名 As New List(Of String)
             Dim 行 As Integer
-            ' Only the first five header cells of row 0 are scanned, and only 伝票番号 is required
-            ' among them.
+            ' Only the first five header cells of row 0 are scanned, and the four columns read below
+            ' are required among them.
             For 列 = 0 To 4
                 項目名.Add(ex.Pos(列, 0).Str)
             Next
             If Not 項目名.Contains("伝票番号") Then
                 Throw New Exception("ファイルに伝票番号が含まれていません。")
             End If
+            For Each 必須項目 In {"加盟店ｺｰﾄﾞ", "数量", "金額"}
+                If Not 項目名.Contains(必須項目) Then Throw New Exception("ファイルに" & 必須項目 & "が含まれていません。")
+            Next
             行 = 1
             Dim 伝票列 As Integer = 項目名.IndexOf("伝票番号")
             Dim 加盟店番号列 As Integer = 項目名.IndexOf("加盟店ｺｰﾄﾞ")
@@ -125,10 +129,14 @@ Partial Public Class 請求
 
     Private Sub cmdSave_Click(sender As Object, e As RoutedEventArgs) Handles cmdSave.Click
         ' This pairs with the BeginLoadData in cmdNewRow and turns constraint checking back on. A
-        ' violation throws here, before anything is saved.
-        source.EndLoadData()
-        SaveData()
-        Close()
+        ' violation throws here, before anything is saved; any error is shown and the window stays open.
+        Try
+            source.EndLoadData()
+            SaveData()
+            Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     Private Sub SaveData()
         Using TableAdapter As New 換金振込DataSetTableAdapters.請求TableAdapter
@@ -151,9 +159,9 @@ Partial Public Class 請求
 
     Private Sub cmdNewRow_Click(sender As Object, e As RoutedEventArgs) Handles cmdNewRow.Click
         Dim dr As 換金振込DataSet.請求Row = source.New請求Row
-        ' Max compares strings, which matches numeric order only because slip numbers are padded
-        ' to the same width. For example, "0042" gives "0043".
-        dr.伝票番号 = (CInt(source.Max(Function(r) r.伝票番号)) + 1).ToString("d4")
+        ' Slip numbers are compared as numbers, so widths may differ. For example, "0042" gives
+        ' "0043", and the first row gets "0001".
+        dr.伝票番号 = (source.Select(Function(r) CInt(r.伝票番号)).DefaultIfEmpty().Max() + 1).ToString("d4")
         ' Constraint checking is turned off so the new row can be added before its other fields
         ' are filled in.
         source.BeginLoadData()
@@ -161,7 +169,7 @@ Partial Public Class 請求
         ' When the table was empty at BeginLoadData, it holds back the list's change notices until
         ' EndLoadData, so the list is refreshed to show the new row.
         請求List.Items.Refresh()
-        請求List.SelectedItem = dr
+        請求List.SelectedItem = source.DefaultView.Cast(Of System.Data.DataRowView).First(Function(v) v.Row Is dr)
     End Sub
 
     Private Sub cmdDeleteProsessed_Click(sender As Object, e As RoutedEventArgs) Handles cmdDeleteProsessed.Click

@@ -37,7 +37,7 @@ Namespace 換金振込DataSetTableAdapters
         '''<summary>
         '''Fills what 店舗情報 shows: 銀行マスタ with 銀行, 口座 and 店舗. 店舗情報 calls this each time it is
         '''activated, after each of its message boxes too, so fetched rows are merged by key, as 請求 does,
-        '''and the selected shop and rows not yet saved stay.
+        '''and the selected shop, rows not yet saved and unsaved edits stay.
         '''</summary>
         Public Sub Fill店舗情報(ByVal connectionString As String, ByVal dataSet As 換金振込DataSet)
             Using con As New Global.System.Data.SqlClient.SqlConnection(connectionString)
@@ -48,6 +48,8 @@ Namespace 換金振込DataSetTableAdapters
                     bank.ClearBeforeFill = False
                     account.ClearBeforeFill = False
                     shop.ClearBeforeFill = False
+                    account.Adapter.FillLoadOption = Global.System.Data.LoadOption.PreserveChanges
+                    shop.Adapter.FillLoadOption = Global.System.Data.LoadOption.PreserveChanges
                     bank.FillWith銀行Table(dataSet)
                     account.Fill(dataSet.口座)
                     shop.Fill(dataSet.店舗)

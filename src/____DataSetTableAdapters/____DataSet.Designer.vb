@@ -432,7 +432,7 @@ Namespace 換金振込DataSetTableAdapters
                     Next
                     If (InClauseLength = 1000) Then
                         For k As Integer = (加盟店番号のArray.Count Mod 1000) To 999
-                            cmd.Parameters("@p" & CStr(k + 1)).Value = Nothing
+                            cmd.Parameters("@p" & CStr(k + 1)).Value = Global.System.DBNull.Value
                         Next
                     End If
                     Me.Adapter.Fill(店舗Table)

@@ -34,6 +34,15 @@ Namespace 換金振込DataSetTableAdapters
             End Set
         End Property
 
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me.Command.Transaction
+            End Get
+            Set
+                Me.Command.Transaction = value
+            End Set
+        End Property
+
         Public Property ClearBeforeFill As Boolean = true
 
         Private ReadOnly Property Command() As Global.System.Data.SqlClient.SqlCommand

@@ -11,7 +11,7 @@ Public Class データ出力
     Dim _振込み日 As Date = Today
     Dim source As 換金振込DataSet = CType(Application.Current.Resources("dataCashe"), 換金振込DataSet)
     Dim saveTo As New Microsoft.Win32.SaveFileDialog
-    Dim _connection As System.Data.Common.DbConnection = New System.Data.SqlClient.SqlConnection(Application.Current.Resources("DbConnectionString"))
+    Dim _connection As New System.Data.SqlClient.SqlConnection(Application.Current.Resources("DbConnectionString"))
     Dim _transaction As System.Data.SqlClient.SqlTransaction
 
     Private Sub データ出力_Loaded(ByVal sender As Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Loaded
@@ -37,9 +37,9 @@ Public Class データ出力
             ' three run against it in one serializable transaction: a claim added meanwhile waits
             ' and is neither written nor stamped. Finally closes it, rolling back when export fails.
             _connection.Open()
-            _transaction = CType(_connection.BeginTransaction(System.Data.IsolationLevel.Serializable), System.Data.SqlClient.SqlTransaction)
+            _transaction = _connection.BeginTransaction(System.Data.IsolationLevel.Serializable)
             Using tableAdapter As New 換金振込DataSetTableAdapters.振込データTableAdapter
-                tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
+                tableAdapter.Connection = _connection
                 tableAdapter.Transaction = _transaction
                 tableAdapter.FillBy未処理分(acceptance)
             End Using
@@ -91,14 +91,14 @@ Public Class データ出力
 
     Public Sub LoadBank(ByVal table As 換金振込DataSet.銀行マスタDataTable)
         Using tableAdapter As New 換金振込DataSetTableAdapters.銀行マスタTableAdapter
-            tableAdapter.Connection = CType(_connection, System.Data.SqlClient.SqlConnection)
+            tableAdapter.Connection = _connection
             tableAdapter.Transaction = _transaction
             tableAdapter.Fill(table)
         End Using
     End Sub
 
     Private Sub Mark振込み済()
-        Using command As System.Data.SqlClient.SqlCommand = CType(_connection.CreateCommand, System.Data.SqlClient.SqlCommand)
+        Using command As System.Data.SqlClient.SqlCommand = _connection.CreateCommand
             command.Transaction = _transaction
             command.CommandText = "UPDATE [請求] SET [振込処理日時] = @pDate WHERE [振込処理日時] IS NULL"
             command.Parameters.Add("@pDate", System.Data.SqlDbType.DateTime)

@@ -1,7 +1,5 @@
 Imports System.ComponentModel
 Imports System.Windows
-Imports ExcelCreator.Creator
-Imports System.Data.SqlClient
 
 Class Window1
 
@@ -58,13 +56,9 @@ Class Window1
         ' button enabled.
         ds.Clear()
 
-        Dim con As SqlConnection = Nothing
-
         ' Any failure while loading leaves every button but the connection one disabled, as set
         ' above, with no message.
         Try
-            Dim bld = New SqlConnectionStringBuilder(s)
-
             Using adpm = New 換金振込DataSetTableAdapters.TableAdapterManager
                 ' The screens unlock in a chain: bank master rows enable shops, shop rows enable
                 ' claims, and claim rows plus a non-empty account number enable export.
@@ -86,11 +80,6 @@ Class Window1
             End Using
 
         Catch ex As Exception
-        Finally
-            If con IsNot Nothing Then
-                con.Close()
-                con.Dispose()
-            End If
         End Try
     End Sub
 End Class

@@ -99,7 +99,6 @@ Public Class 店舗情報
         If 支店ComboBox Is Nothing Then Exit Sub
         Dim dv As System.Data.DataRowView = DirectCast(e.Source, ComboBox).SelectedItem
         If dv Is Nothing Then Exit Sub
-        Dim bank As 換金振込DataSet.銀行Row = dv.Row
         支店ComboBox.SelectedValue = 店舗リスト.SelectedItem.Row.支店コード
     End Sub
 

@@ -57,13 +57,12 @@ Partial Public Class 請求
         If Not IO.File.Exists(fileName) Then
             Throw New IO.FileNotFoundException("指定されたファイルが見つかりません。")
         End If
-        Dim fn As String = fileName
         Dim ex As New AdvanceSoftware.ExcelCreator.Creator
         Try
             ' Names ending in "xls" in any case are read as xls, and everything else as xlsx. For
             ' example, "a.XLS" is read as xls and "a.xlsx" as xlsx.
             ex.ExcelFileType = If(fileName.EndsWith("xls", StringComparison.CurrentCultureIgnoreCase), AdvanceSoftware.ExcelCreator.ExcelFileType.xls, AdvanceSoftware.ExcelCreator.ExcelFileType.xlsx)
-            ex.ReadBook(fn)
+            ex.ReadBook(fileName)
             Select Case ex.ErrorNo
                 Case AdvanceSoftware.ExcelCreator.ErrorNo.NoError
                     'nothing to do

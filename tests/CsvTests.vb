@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' J3 and J4: the CSV imports of the bank master and of shops with their accounts, called as
+''' The CSV imports of the bank master and of shops with their accounts, called as
 ''' 銀行マスタ and 店舗情報 call them.
 ''' </summary>
 Public Class CsvTests

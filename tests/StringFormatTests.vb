@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' J5 and the record fields: kana made half-width as 振込元 does while the holder name is typed,
+''' Kana made half-width as 振込元 does while the holder name is typed,
 ''' and the helpers that fit names into the transfer file's fields.
 ''' </summary>
 Public Class StringFormatTests

@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' J7: the header record from 委託者Settings and the data and trailer records from 振込データ, as
+''' The header record from 委託者Settings and the data and trailer records from 振込データ, as
 ''' データ出力 writes them. The settings are read at their defaults: bank 0017, branch 491.
 ''' </summary>
 Public Class TransferFileTests
